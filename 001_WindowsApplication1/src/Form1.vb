@@ -1,0 +1,21 @@
+Option Strict On
+Option Explicit On
+
+Public Class Form1
+
+    ''' <summary>
+    ''' Wired to the Record button by Handles, not by the method name.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+        btnCalculate.Visible = True
+        txtName.ReadOnly = True
+
+    End Sub
+
+
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstLetterInfo.SelectedIndexChanged
+        ' Selecting any line empties the whole output list.
+        lstLetterInfo.Items.Clear()
+    End Sub
+
+End Class

@@ -18,4 +18,17 @@ Public Class Form1
         lstLetterInfo.Items.Clear()
     End Sub
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        txtName.Clear()
+        txtLetter.Clear()
+        txtNumber.Clear()
+        lstLetterInfo.Items.Clear()
+        txtName.ReadOnly = False
+        txtName.Focus()
+    End Sub
+
 End Class

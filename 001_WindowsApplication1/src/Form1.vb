@@ -14,8 +14,6 @@ Public Class Form1
 
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstLetterInfo.SelectedIndexChanged
-        ' Selecting any line empties the whole output list.
-        lstLetterInfo.Items.Clear()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -40,11 +40,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SelectingALineEmptiesOutputList()
+    Public Sub SelectingALineKeepsOutputList()
         Dim output = Find(Of ListBox)("lstLetterInfo")
         output.Items.AddRange({"Y 3", "Z 1"})
         output.SelectedIndex = 1
-        Assert.Empty(output.Items)
+        Assert.Equal({"Y 3", "Z 1"}, output.Items.Cast(Of String)())
+        Assert.Equal(1, output.SelectedIndex)
     End Sub
 
     <Fact>

@@ -17,10 +17,10 @@ Public Class Calculate
         If txtName.Text.Contains(",") = False Then
             btnCalculate.Visible = False
             MsgBox("Improper Name Entry")
-            intCounter = intCounter - 1
             txtName.ReadOnly = False
             txtName.Clear()
             txtName.Focus()
+            Exit Sub
         End If
         Dim strLetterOut As String
         Dim intNumber As Integer
@@ -36,6 +36,7 @@ Public Class Calculate
         Else
             MsgBox("Must enter a letter")
             intCounter = intCounter - 1
+            btnCalculate.Visible = intCounter > 0
         End If
         mtbLetter.Clear()
         mtbNumber.Clear()
@@ -86,8 +87,8 @@ Public Class Calculate
         Dim intLoc As Integer
         Dim intLoc2 As Integer
         intLoc = txtName.Text.IndexOf(",")
-        intLoc2 = txtName.Text.IndexOf(" ")
-        ' FirstName starts at the first space, so "Smith, Ann" yields " Ann" and "Smith".
+        intLoc2 = intLoc + 1
+        ' FirstName starts just after the comma, so "Smith, Ann" yields " Ann" and "Smith".
         FirstName = txtName.Text.Substring(intLoc2)
         LastName = txtName.Text.Substring(0, intLoc)
     End Sub

@@ -74,6 +74,10 @@ Public Class CalculateTests
         Assert.Equal({"Improper Name Entry"}, Record("Ann Smith", "Y", "3"))
         Assert.Equal("", Find(Of TextBox)("txtName").Text)
         Assert.False(Find(Of TextBox)("txtName").ReadOnly)
+        ' The rejected entry adds nothing to the totals.
+        Record("Smith, Ann", "Z", "1")
+        Click("btnCalculate")
+        Assert.EndsWith("recorded: 1" & vbNewLine & vbNewLine & " Current Total Average: 1.0", Find(Of TextBox)("txtOutput").Text)
     End Sub
 
     <Fact>
@@ -99,6 +103,11 @@ Public Class CalculateTests
         Click("btnCalculate")
         Assert.Equal(" Ann Smith" & vbNewLine & vbNewLine & " Number of letters recorded: 2" _
                      & vbNewLine & vbNewLine & " Current Total Average: 5.5", Find(Of TextBox)("txtOutput").Text)
+        ' A name with no space after the comma.
+        Click("Button2")
+        Record("Smith,Ann", "Z", "1")
+        Click("btnCalculate")
+        Assert.StartsWith("Ann Smith" & vbNewLine, Find(Of TextBox)("txtOutput").Text)
     End Sub
 
     <Fact>

@@ -4,16 +4,16 @@ Option Explicit On
 Public Class Form1
 
     ''' <summary>
-    ''' Wired to the Record button by Handles, not by the method name.
+    ''' btnCalculate is the button labelled Record.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         btnCalculate.Visible = True
         txtName.ReadOnly = True
 
     End Sub
 
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstLetterInfo.SelectedIndexChanged
+    Private Sub lstLetterInfo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstLetterInfo.SelectedIndexChanged
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -24,14 +24,14 @@ Public Class Calculate
         End If
         Dim strLetterOut As String
         Dim intNumber As Integer
-        Dim intSum As Double
+        Dim intSum As Integer
         strLetterOut = mtbLetter.Text
         ' The blank check above keeps an empty string out of this conversion. The mask allows at
         ' most five digits.
         intNumber = mtbNumber.Text
         intSum = CalculatePoints(strLetterOut, intNumber)
         If mtbLetter.Text <> "" Then
-            intLetterSum = intLetterSum + CInt(intSum)
+            intLetterSum = intLetterSum + intSum
             intLetterTimes = intLetterTimes + intNumber
         Else
             MsgBox("Must enter a letter")

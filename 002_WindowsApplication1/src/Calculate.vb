@@ -22,14 +22,14 @@ Public Class Calculate
             txtName.Focus()
             Exit Sub
         End If
-        Dim strLetterOut As String
+        Dim strLetter As String
         Dim intNumber As Integer
         Dim intSum As Integer
-        strLetterOut = mtbLetter.Text
+        strLetter = mtbLetter.Text
         ' The blank check above keeps an empty string out of this conversion. The mask allows at
         ' most five digits.
         intNumber = mtbNumber.Text
-        intSum = CalculatePoints(strLetterOut, intNumber)
+        intSum = CalculatePoints(strLetter, intNumber)
         If mtbLetter.Text <> "" Then
             intLetterSum = intLetterSum + intSum
             intLetterTimes = intLetterTimes + intNumber
@@ -42,11 +42,11 @@ Public Class Calculate
         mtbNumber.Clear()
         mtbLetter.Focus()
     End Sub
-    Public Function CalculatePoints(ByVal LetterOutput As String, ByVal NumLetters As Integer) As Integer
+    Public Function CalculatePoints(ByVal Letter As String, ByVal NumLetters As Integer) As Integer
         Dim intReturn As Integer
         ' Points per letter: V 4, W 5, X 3, Y 7, Z 1, any other 0. The result is value times
         ' count, so "Y" with 3 gives 21.
-        Select Case LetterOutput
+        Select Case Letter
             Case "V", "v"
                 intReturn = 4
                 ' Every branch counts one entry, Case Else included, and btnRecord_Click subtracts
